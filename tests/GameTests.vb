@@ -163,6 +163,7 @@ Public Class GameTests
                 Assert.Equal(Color.Black, Tile(form, picked(1)).ForeColor)
                 Assert.Equal(picked, Picks(form))
                 WaitFor(Function() picked.All(Function(n) Tile(form, n).ForeColor = Color.White), 3)
+                Assert.False(TimerOf(form, "Timer2").Enabled)
             Next
             Assert.Equal(Color.Black, Tile(form, 9).ForeColor)
             Assert.Equal(Color.Black, Tile(form, pair).ForeColor)
