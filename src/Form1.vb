@@ -714,7 +714,7 @@ Public Class Form1
                     Button16.ForeColor = Color.White
 
             End Select
-            Label13.Text = "1"
+            Label13.Text = "2"
 
             ' Stopping here makes each mismatch hide its tiles once. The next mismatch starts the
             ' timer again.
@@ -725,10 +725,14 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Called right after every single Add, so the count never goes past 3. Dropping index 0 keeps
+    ''' Called right after every single Add, so the count never goes past 3. A mismatch that Timer2
+    ''' has not hidden yet is hidden first, while it is still index 0 and 1. Dropping index 0 keeps
     ''' the two most recent picks.
     ''' </summary>
     Private Sub TrimChoices()
+        Do While Timer2.Enabled
+            Timer2_Tick(Timer2, EventArgs.Empty)
+        Loop
         If ListBox1.Items.Count = 3 Then ListBox1.Items.RemoveAt(0)
     End Sub
 

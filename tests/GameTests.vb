@@ -165,6 +165,12 @@ Public Class GameTests
                 WaitFor(Function() picked.All(Function(n) Tile(form, n).ForeColor = Color.White), 3)
                 Assert.False(TimerOf(form, "Timer2").Enabled)
             Next
+            ' A tile picked before Timer2 fires must not take the place of the mismatched pair.
+            Click(Tile(form, 14))
+            Click(Tile(form, 15))
+            Click(Tile(form, 16))
+            WaitFor(Function() {14, 15}.All(Function(n) Tile(form, n).ForeColor = Color.White), 3)
+            Assert.Equal(Color.Black, Tile(form, 16).ForeColor)
             Assert.Equal(Color.Black, Tile(form, 9).ForeColor)
             Assert.Equal(Color.Black, Tile(form, pair).ForeColor)
         End Using
