@@ -586,28 +586,28 @@ Public Class Form1
         'در این قسمت اعداد هر دکمه را برابر عددی رندوم قرار داده ایم
         Dim RAND As New Random()
         Dim num As Integer
-        Dim temp As Integer = 0
-        ' Nine slots for eight values. Only t(0) to t(7) are ever filled, so t(8) stays 0. Zero
-        ' can never equal a drawn number, so every scan that finds no duplicate reaches the last
-        ' index.
-        Dim t(8) As Integer
-        Do Until temp = 8
+        Dim dealt As Integer = 0
+        ' Nine slots for eight values. Only dealtNumbers(0) to dealtNumbers(7) are ever filled, so
+        ' dealtNumbers(8) stays 0. Zero can never equal a drawn number, so every scan that finds no
+        ' duplicate reaches the last index.
+        Dim dealtNumbers(8) As Integer
+        Do Until dealt = 8
             ' Random.Next excludes its upper bound, so num is 1 to 8. Repeats are drawn again, so
             ' the loop usually takes about 22 draws in total (8 × the eighth harmonic number ≈
             ' 21.7).
             num = RAND.Next(1, 9)
-            For i = 0 To t.GetUpperBound(0)
-                If t(i) = num Then
+            For i = 0 To dealtNumbers.GetUpperBound(0)
+                If dealtNumbers(i) = num Then
                     Exit For
                 End If
-                ' Reaching the last index without an earlier Exit For means num is not yet in t,
-                ' so it is taken as the next value.
-                If i = t.GetUpperBound(0) Then
-                    t(temp) = num
-                    temp += 1
-                    ' temp has just been incremented, so it is 1 for the first accepted value,
+                ' Reaching the last index without an earlier Exit For means num is not yet in
+                ' dealtNumbers, so it is taken as the next value.
+                If i = dealtNumbers.GetUpperBound(0) Then
+                    dealtNumbers(dealt) = num
+                    dealt += 1
+                    ' dealt has just been incremented, so it is 1 for the first accepted value,
                     ' which goes to Button1.
-                    Select Case temp
+                    Select Case dealt
                         Case 1
                             Button1.Text = num
                         Case 2
